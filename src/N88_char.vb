@@ -235,6 +235,7 @@ Public Class N88_char
     '
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
         Gr.Clear(picBackColor.BackColor)
+        picConv.Refresh()
         lstData.Items.Clear()
         txtData.Text = ""
         txtData.Focus()
@@ -411,7 +412,7 @@ Public Class N88_char
         If cdlFileOpen.FileName <> "" Then
             kkk = cdlFileOpen.FileName
             ' Strips the folder and extension so the last file's base name can be reused.
-            kkk = kkk.Substring(kkk.LastIndexOf("\"c) + 1)
+            kkk = kkk.Substring(kkk.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1)
             kkk = kkk.Substring(0, kkk.LastIndexOf("."c))
         Else
             kkk = "NoTitle"
@@ -424,7 +425,7 @@ Public Class N88_char
             ' The saved PNG name becomes the base for the next suggested name.
             cdlFileOpen.FileName = cdlFileSave.FileName
             kkk = cdlFileOpen.FileName
-            Sdir = kkk.Substring(0, kkk.LastIndexOf("\"c))
+            Sdir = kkk.Substring(0, kkk.LastIndexOf(IO.Path.DirectorySeparatorChar))
             ' The file format comes from the image, not from the extension. GDI+ writes a bitmap
             ' made in memory as PNG.
             picConv.Image.Save(kkk)
@@ -580,6 +581,18 @@ Public Class N88_char
 
     End Sub
     '
+    ' ＊外字データの消去
+    '
+    Private Sub btnPatternDataClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPatternDataClear.Click
+        Dim fNum As Integer
+        Gp.Clear(picBackColor.BackColor)
+        For fNum = 1 To 16
+            grpKPLOAD.Controls("txtData" + fNum.ToString("00")).Text = ""
+        Next fNum
+        picPattern.Refresh()
+        txtData01.Focus()
+    End Sub
+    '
     ' ＊外字の作成
     '
     Private Sub btnPatternDraw_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPatternDraw.Click
@@ -617,7 +630,7 @@ Public Class N88_char
             For jjj = 0 To 1
                 For bitNo = 0 To 7
                     ' Bp is not cleared before drawing, so pixels set by an earlier draw stay lit
-                    ' until a data load clears it.
+                    ' until a data load or the clear button clears it.
                     If (bbb(iii * 2 + jjj) And (2 ^ (7 - bitNo))) <> 0 Then
                         Bp.SetPixel(jjj * 8 + bitNo, iii, picForeColor.BackColor)
                     End If
@@ -637,7 +650,7 @@ Public Class N88_char
         End If
         If cdlFileOpen.FileName <> "" Then
             kkk = cdlFileOpen.FileName
-            kkk = kkk.Substring(kkk.LastIndexOf("\"c) + 1)
+            kkk = kkk.Substring(kkk.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1)
             kkk = kkk.Substring(0, kkk.LastIndexOf("."c))
         Else
             kkk = "NoTitle"
@@ -648,7 +661,7 @@ Public Class N88_char
         If cdlFileSave.ShowDialog() = Windows.Forms.DialogResult.OK Then
             cdlFileOpen.FileName = cdlFileSave.FileName
             kkk = cdlFileOpen.FileName
-            Sdir = kkk.Substring(0, kkk.LastIndexOf("\"c))
+            Sdir = kkk.Substring(0, kkk.LastIndexOf(IO.Path.DirectorySeparatorChar))
             picPattern.Image.Save(kkk)
             MsgBox("外字を保存しました", MsgBoxStyle.Information, "通知")
         End If
