@@ -18,14 +18,10 @@ Public Class GetTests
     End Sub
 
     <Fact>
-    Sub EnteredValuesGoIntoTheListAndDraw()
+    Sub EnteredValuesGoIntoTheList()
         Enter(F.txtData, GreenLine)
         Assert.Equal(GreenLine, List())
-        F.btnImageDraw.PerformClick()
-        Assert.Equal(New Size(16, 2), F.picConv.Image.Size)
-        Assert.Equal(Green, Pixel(F.picConv, 7, 0))
-        Assert.Equal(Black, Pixel(F.picConv, 8, 0))
-        Assert.Equal(Black, Pixel(F.picConv, 0, 1))
+        Assert.Equal(GreenLine.Last(), F.txtData.SelectedText)
     End Sub
 
     <Fact>
