@@ -5,7 +5,8 @@ Imports System.Reflection
 ''' <summary>
 ''' Opens the N88_char form as the program does and answers its dialogs as a user would: a timer
 ''' finds the open dialog, types the next queued file name or picks the next queued colour, and
-''' clicks its accept button; the name that the dialog suggested goes into Suggested. Message boxes are read into Messages and closed with OK.
+''' clicks its accept button; the name that the dialog suggested goes into Suggested. Message
+''' boxes are read into Messages and closed with OK.
 ''' </summary>
 Public MustInherit Class FormTest
     Implements IDisposable
@@ -34,7 +35,9 @@ Public MustInherit Class FormTest
                 name.Text = Files.Dequeue()
             ElseIf dialog.Text = "Color" Then
                 Dim wanted As Color = Colors.Dequeue()
-                Dim cell As Control = dialog.Controls.Cast(Of Control).SelectMany(Function(c) c.Controls.Cast(Of Control)).First(Function(c) c.GetType().Name = "SmallColorControl" AndAlso CType(c.GetType().GetProperty("InternalColor", Hidden).GetValue(c), Color).ToArgb() = wanted.ToArgb())
+                Dim cell As Control = dialog.Controls.Cast(Of Control).SelectMany(Function(c) c.Controls.Cast(Of Control)).First(
+                    Function(c) c.GetType().Name = "SmallColorControl" AndAlso
+                                CType(c.GetType().GetProperty("InternalColor", Hidden).GetValue(c), Color).ToArgb() = wanted.ToArgb())
                 Raise(cell, "OnClick", EventArgs.Empty)
             Else
                 Messages.Add(CStr(dialog.GetType().GetField("msgbox_text", Hidden).GetValue(dialog)))
