@@ -65,8 +65,8 @@ Public Class N88_char
             If txtData.Text <> "" Then
                 Try
                     ' The first two entries are the width and height. D does not exist until the
-                    ' second one is added, so these two are not converted here and are read back
-                    ' from the list below.
+                    ' second one is added, so these two are only checked here and are read back
+                    ' from the list below, in the same radix.
                     If Cnt > 1 Then
                         '
                         '   リストボックスにデータが存在している場合
@@ -83,6 +83,8 @@ Public Class N88_char
                             '
                             D(Cnt) = System.Convert.ToInt16(txtData.Text, 16)  '   １６進数文字を１６進数変数へ格納
                         End If
+                    Else
+                        System.Convert.ToInt16(txtData.Text, If(radDecimal.Checked, 10, 16))
                     End If
                 Catch exp As Exception
                     ' A value out of Int16 range, a letter that is not a hex digit, or a slot past
@@ -99,8 +101,8 @@ Public Class N88_char
                     '
                     '   画像情報の場合
                     '
-                    lx = Integer.Parse(lstData.Items(0).ToString) ' X方向の画素数
-                    ly = Integer.Parse(lstData.Items(1).ToString) ' Y方向の画素数
+                    lx = System.Convert.ToInt16(lstData.Items(0).ToString, If(radDecimal.Checked, 10, 16)) ' X方向の画素数
+                    ly = System.Convert.ToInt16(lstData.Items(1).ToString, If(radDecimal.Checked, 10, 16)) ' Y方向の画素数
                     If radColor.Checked Then
                         '
                         '   カラーの場合
@@ -145,12 +147,21 @@ Public Class N88_char
             '   ヘッダー情報から画素数を求める
             '
             FileOpen(1, wdir, OpenMode.Input)
-            Input(1, x)
-            Input(1, y)
-            ' FileClose takes its file numbers as an array.
-            ReDim fNum(0)
-            fNum(0) = 1
-            FileClose(fNum)
+            ' The header is read in the chosen radix, as the values below are.
+            Try
+                Input(1, kkk)
+                x = System.Convert.ToInt16(kkk, If(radDecimal.Checked, 10, 16))
+                Input(1, kkk)
+                y = System.Convert.ToInt16(kkk, If(radDecimal.Checked, 10, 16))
+            Catch exp As Exception
+                MessageBox.Show(exp.Message)
+                Exit Sub
+            Finally
+                ' FileClose takes its file numbers as an array.
+                ReDim fNum(0)
+                fNum(0) = 1
+                FileClose(fNum)
+            End Try
             If radColor.Checked Then
                 '
                 '   カラーモードの場合
@@ -208,6 +219,8 @@ Public Class N88_char
                 ' Sized to the raw width here; drawing later widens it to a multiple of 8.
                 .Width = x
                 .Height = y
+                Gr.Dispose()
+                Bm.Dispose()
                 Bm = New Bitmap(.Width, .Height)
                 .Image = Bm
                 Gr = Graphics.FromImage(.Image)
@@ -222,7 +235,7 @@ Public Class N88_char
                 If radDecimal.Checked Then
                     lstData.Items.Add(D(x).ToString)
                 Else
-                    lstData.Items.Add(D(x).ToString("X"))
+                    lstData.Items.Add((D(x) And &HFFFF).ToString("X"))
                 End If
                 lstData.SelectedIndex = lstData.Items.Count - 1
             Next x
@@ -287,6 +300,8 @@ Public Class N88_char
         '
         '   画像の大きさを求める
         '
+        ' Nothing is drawn until the list holds the width and height.
+        If Cnt < 2 Then Exit Sub
         lx = D(0)
         cx = D(1)
         If radColor.Checked Then
@@ -310,6 +325,8 @@ Public Class N88_char
             ' width of 10 gives 16.
             .Width = ((lx + 7) \ 8) * 8
             .Height = cx
+            Gr.Dispose()
+            Bm.Dispose()
             Bm = New Bitmap(.Width, .Height)
             .Image = Bm
             Gr = Graphics.FromImage(.Image)
@@ -318,6 +335,8 @@ Public Class N88_char
         ' Two bytes for each of D(0) to D(dcx). Example: 16×16 colour gives dcx = 51 and 104
         ' bytes, of which bytes 0-3 hold the width and height words.
         ReDim bb(((dcx + 1) * 2) - 1)
+        ' D is sized for the mode chosen when the size was taken; words it lacks are drawn as 0.
+        If UBound(D) < dcx Then ReDim Preserve D(dcx)
         '
         '   配列へデータ取込（Byte単位へ分解）
         '
@@ -413,7 +432,7 @@ Public Class N88_char
             kkk = cdlFileOpen.FileName
             ' Strips the folder and extension so the last file's base name can be reused.
             kkk = kkk.Substring(kkk.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1)
-            kkk = kkk.Substring(0, kkk.LastIndexOf("."c))
+            kkk = IO.Path.GetFileNameWithoutExtension(kkk)
         Else
             kkk = "NoTitle"
         End If
@@ -542,12 +561,14 @@ Public Class N88_char
             '   コンディション情報を表示する
             '
             lstData.Items.Clear()
+            ' As after the clear button, the next two entries are the width and height again.
+            Cnt = 0
             For fNum = 1 To 16
                 msh = "txtData" + fNum.ToString("00")
                 If radDecimal.Checked Then
                     grpKPLOAD.Controls(msh).Text = wLoad(fNum - 1).ToString
                 Else
-                    grpKPLOAD.Controls(msh).Text = wLoad(fNum - 1).ToString("X")
+                    grpKPLOAD.Controls(msh).Text = (wLoad(fNum - 1) And &HFFFF).ToString("X")
                 End If
             Next fNum
         End If
@@ -607,11 +628,17 @@ Public Class N88_char
         '
         For fNum = 0 To 15
             msh = grpKPLOAD.Controls("txtData" + (fNum + 1).ToString("00")).Text
-            If radDecimal.Checked Then
-                wNum(fNum) = Integer.Parse(msh)
-            Else
-                wNum(fNum) = System.Convert.ToInt32(msh, 16)
-            End If
+            Try
+                If radDecimal.Checked Then
+                    wNum(fNum) = Integer.Parse(msh)
+                Else
+                    wNum(fNum) = System.Convert.ToInt32(msh, 16)
+                End If
+            Catch exp As Exception
+                ' An empty box or one that is not a number leaves the pattern as it was.
+                MessageBox.Show(exp.Message)
+                Exit Sub
+            End Try
         Next fNum
         For fNum = 0 To 15
             kkk = "0000" + wNum(fNum).ToString("X")
@@ -626,11 +653,10 @@ Public Class N88_char
         '
         ' 画像形式へ変換
         '
+        Gp.Clear(picBackColor.BackColor)
         For iii = 0 To 15
             For jjj = 0 To 1
                 For bitNo = 0 To 7
-                    ' Bp is not cleared before drawing, so pixels set by an earlier draw stay lit
-                    ' until a data load or the clear button clears it.
                     If (bbb(iii * 2 + jjj) And (2 ^ (7 - bitNo))) <> 0 Then
                         Bp.SetPixel(jjj * 8 + bitNo, iii, picForeColor.BackColor)
                     End If
@@ -651,13 +677,14 @@ Public Class N88_char
         If cdlFileOpen.FileName <> "" Then
             kkk = cdlFileOpen.FileName
             kkk = kkk.Substring(kkk.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1)
-            kkk = kkk.Substring(0, kkk.LastIndexOf("."c))
+            kkk = IO.Path.GetFileNameWithoutExtension(kkk)
         Else
             kkk = "NoTitle"
         End If
         cdlFileOpen.FileName = kkk + ".n88"
         cdlFileSave.FileName = kkk + ".png"
-        ' The dialog keeps the filter and default extension from its last use.
+        cdlFileSave.DefaultExt = ".png"
+        cdlFileSave.Filter = "N88画像データ(*.png)|*.png|総てのファイル(*.*)|*.*"
         If cdlFileSave.ShowDialog() = Windows.Forms.DialogResult.OK Then
             cdlFileOpen.FileName = cdlFileSave.FileName
             kkk = cdlFileOpen.FileName

@@ -47,6 +47,25 @@ Public Class GetTests
     End Sub
 
     <Fact>
+    Sub HexEntryTakesTheSizeInHex()
+        F.radHexaDecimal.Checked = True
+        Enter(F.txtData, "G", "20", "1", "0", "0", "0", "0", "FF")
+        Assert.Equal({"20", "1", "0", "0", "0", "0", "FF"}, List())
+        Assert.Single(Messages)
+        F.btnImageDraw.PerformClick()
+        Assert.Equal(New Size(32, 1), F.picConv.Image.Size)
+        Assert.Equal(Green, Pixel(F.picConv, 0, 0))
+    End Sub
+
+    <Fact>
+    Sub DrawBeforeTheSizeDoesNothing()
+        F.btnImageDraw.PerformClick()
+        Enter(F.txtData, "8")
+        F.btnImageDraw.PerformClick()
+        Assert.Equal(F.picConv.Size, F.picConv.Image.Size)
+    End Sub
+
+    <Fact>
     Sub DataSaveWritesEachListRowAsALine()
         F.radHexaDecimal.Checked = True
         Enter(F.txtData, "10", "2", "FF")
@@ -69,11 +88,12 @@ Public Class GetTests
     <Fact>
     Sub DataLoadShowsTheChosenRadixAndStopsPastTheSize()
         F.radHexaDecimal.Checked = True
-        ' 8x1 colour holds three words after the size; the fourth stops the read.
-        IO.File.WriteAllLines(Path("a.n88"), {"8", "1", "FF", "10", "0", "7"})
+        ' 10x1 colour holds five words after the size; the sixth stops the read.
+        IO.File.WriteAllLines(Path("a.n88"), {"A", "1", "FFFF", "10", "0", "0", "0", "7"})
         Files.Enqueue(Path("a.n88"))
         F.btnLoad.PerformClick()
-        Assert.Equal({"8", "1", "FF", "10", "0"}, List())
+        Assert.Equal({"A", "1", "FFFF", "10", "0", "0", "0"}, List())
+        Assert.Equal(New Size(10, 1), F.picConv.Size)
         Assert.Single(Messages)
     End Sub
 
@@ -119,6 +139,10 @@ Public Class GetTests
         Assert.Equal(Color.Red.ToArgb(), Pixel(F.picConv, 1, 0))
         Assert.Equal(Color.Blue.ToArgb(), Pixel(F.picConv, 7, 1))
         Assert.Equal(Color.Red.ToArgb(), Pixel(F.picConv, 0, 1))
+        ' Colour chosen after the size was taken: the planes that were not entered are 0.
+        F.radColor.Checked = True
+        F.btnImageDraw.PerformClick()
+        Assert.Equal(Color.FromArgb(0, 0, 255).ToArgb(), Pixel(F.picConv, 0, 0))
     End Sub
 
     <Fact>
@@ -139,6 +163,13 @@ Public Class GetTests
         F.btnImageSave.PerformClick()
         Assert.Equal("out1.png", Suggested(1))
         Assert.True(IO.File.Exists(Path("out2.png")))
+        ' A data file with no extension gives its whole name.
+        IO.File.WriteAllLines(Path("green"), GreenLine)
+        Files.Enqueue(Path("green"))
+        F.btnLoad.PerformClick()
+        Files.Enqueue("out3.png")
+        F.btnImageSave.PerformClick()
+        Assert.Equal("green.png", Suggested(3))
     End Sub
 
     <Fact>

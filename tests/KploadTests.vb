@@ -47,6 +47,22 @@ Public Class KploadTests
         Files.Enqueue(Path("a.kpl"))
         F.btnPatternDataLoad.PerformClick()
         Assert.Equal(Numbers, Boxes())
+        F.radHexaDecimal.Checked = True
+        IO.File.WriteAllLines(Path("b.kpl"), Enumerable.Repeat("8000", 16))
+        Files.Enqueue(Path("b.kpl"))
+        F.btnPatternDataLoad.PerformClick()
+        Assert.Equal(Enumerable.Repeat("8000", 16), Boxes())
+    End Sub
+
+    <Fact>
+    Sub DataLoadStartsTheImageListAfresh()
+        Enter(F.txtData, "8", "1", "255")
+        IO.File.WriteAllLines(Path("a.kpl"), Numbers)
+        Files.Enqueue(Path("a.kpl"))
+        F.btnPatternDataLoad.PerformClick()
+        Enter(F.txtData, "8", "1", "0", "255")
+        Assert.Equal({"8", "1", "0", "255"}, F.lstData.Items.Cast(Of String))
+        Assert.Empty(Messages)
     End Sub
 
     <Fact>
@@ -80,10 +96,30 @@ Public Class KploadTests
     End Sub
 
     <Fact>
+    Sub PatternDrawShowsOnlyTheNewValuesAndStopsAtAnEmptyBox()
+        Draw(Enumerable.Repeat("65535", 16).ToArray())
+        Draw({"1"}.Concat(Enumerable.Repeat("0", 15)).ToArray())
+        Assert.Equal({New Point(7, 0)}, Lit(Color.White))
+        Assert.Equal(255, Lit(Color.Black).Length)
+        Box(2).Text = ""
+        F.btnPatternDraw.PerformClick()
+        Assert.Single(Messages)
+        Assert.Equal({New Point(7, 0)}, Lit(Color.White))
+    End Sub
+
+    <Fact>
     Sub PatternSaveWritesTheDrawnPatternAsPng()
+        ' A data file with no extension gives the suggested name; a name typed without one
+        ' gets .png, even after a data save.
+        IO.File.WriteAllLines(Path("pat"), Numbers)
+        Files.Enqueue(Path("pat"))
+        F.btnPatternDataLoad.PerformClick()
+        Files.Enqueue(Path("pat.kpl"))
+        F.btnPatternDataSave.PerformClick()
         Draw({"255"}.Concat(Enumerable.Repeat("0", 15)).ToArray())
-        Files.Enqueue(Path("p.png"))
+        Files.Enqueue(Path("p"))
         F.btnPatternSave.PerformClick()
+        Assert.Equal("pat.png", Suggested(2))
         Using png As New Bitmap(Path("p.png"))
             Assert.Equal(Imaging.ImageFormat.Png, png.RawFormat)
             Assert.Equal(Color.White.ToArgb(), png.GetPixel(7, 0).ToArgb())
