@@ -134,7 +134,6 @@ Public Class N88_char
     Private Sub btnLoad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLoad.Click
         Dim kkk, wdir As String
         Dim iPos, x, y As Integer
-        Dim fNum() As Integer
         '
         '   データファイルを開く
         '
@@ -157,10 +156,7 @@ Public Class N88_char
                 MessageBox.Show(exp.Message)
                 Exit Sub
             Finally
-                ' FileClose takes its file numbers as an array.
-                ReDim fNum(0)
-                fNum(0) = 1
-                FileClose(fNum)
+                FileClose(1)
             End Try
             If radColor.Checked Then
                 '
@@ -208,9 +204,7 @@ Public Class N88_char
                     Exit Do
                 End Try
             Loop
-            ReDim fNum(0)
-            fNum(0) = 1
-            FileClose(fNum)
+            FileClose(1)
             '
             '   データの参照域が確定した場合の処理
             '       画像の表示設定
@@ -260,7 +254,6 @@ Public Class N88_char
     ' ＊データの保存
     '
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
-        Dim fNum() As Integer
         Dim i As Integer
         Dim wdir As String
         '
@@ -283,9 +276,7 @@ Public Class N88_char
                     ' entered or loaded.
                     PrintLine(1, lstData.Items(i).ToString)
                 Next i
-                ReDim fNum(0)
-                fNum(0) = 1
-                FileClose(fNum)
+                FileClose(1)
             End If
         End If
     End Sub
@@ -503,7 +494,6 @@ Public Class N88_char
         Dim wLoad() As Integer
         Dim msh, kkk As String
         Dim fNum, wCnt As Integer
-        Dim wClose() As Integer
         '
         '   データファイルを開く
         '
@@ -539,9 +529,7 @@ Public Class N88_char
                     Exit Do
                 End Try
             Loop
-            ReDim wClose(0)
-            wClose(0) = 1
-            FileClose(wClose)
+            FileClose(1)
             If wCnt = 18 Then
                 For fNum = 2 To 17
                     ' Moves values 3-18 down to slots 0-15.
@@ -580,7 +568,6 @@ Public Class N88_char
         Dim fNum As Integer
         Dim wSave As String
         Dim msh As String
-        Dim wClose() As Integer
         '
         '   データファイルを開く
         '
@@ -595,9 +582,7 @@ Public Class N88_char
                 msh = "txtData" + fNum.ToString("00")
                 PrintLine(1, grpKPLOAD.Controls(msh).Text)
             Next fNum
-            ReDim wClose(0)
-            wClose(0) = 1
-            FileClose(wClose)
+            FileClose(1)
         End If
 
     End Sub
