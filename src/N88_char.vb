@@ -41,7 +41,7 @@ Public Class N88_char
     '
     Private Sub txtData_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtData.KeyPress
         Dim kkk As Boolean
-        Dim cx As Integer
+        Dim dcx As Integer
         Dim lx As Integer
         Dim ly As Integer
         Dim xk As Char = e.KeyChar
@@ -107,14 +107,14 @@ Public Class N88_char
                         '
                         '   カラーの場合
                         '
-                        cx = ((((lx + 7) \ 8) * ly * 3) + 4) \ 2 + 1  ' 格納すべきデータバイト数
+                        dcx = ((((lx + 7) \ 8) * ly * 3) + 4) \ 2 + 1  ' 格納すべきデータバイト数
                     Else
                         '
                         '   モノクロの場合
                         '
-                        cx = ((((lx + 7) \ 8) * ly * 1) + 4) \ 2 + 1  ' 格納すべきデータバイト数
+                        dcx = ((((lx + 7) \ 8) * ly * 1) + 4) \ 2 + 1  ' 格納すべきデータバイト数
                     End If
-                    ReDim D(cx)                       '       格納変数の確保
+                    ReDim D(dcx)                       '       格納変数の確保
                     D(0) = lx                      ' X方向の大きさ（画素数）を１番目のデータに
                     D(1) = ly                      ' Y方向の大きさ（画素数）を２番目のデータに
                 End If
@@ -133,7 +133,7 @@ Public Class N88_char
     '
     Private Sub btnLoad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLoad.Click
         Dim kkk, wdir As String
-        Dim iPos, x, y As Integer
+        Dim dcx, x, y As Integer
         '
         '   データファイルを開く
         '
@@ -163,15 +163,15 @@ Public Class N88_char
                 '   カラーモードの場合
                 '   　画像データサイズの分だけを求める（x/8端数切り上げ*y*3、加算バイト + 2バイト単位変換）
                 '
-                iPos = ((((x + 7) \ 8) * y * 3) + 4) \ 2 + 1
+                dcx = ((((x + 7) \ 8) * y * 3) + 4) \ 2 + 1
             Else
                 '
                 '   モノクロの場合
                 '       画像の大きさの分だけを求める（x/8端数切り上げ*y、加算バイト + 2バイト単位変換）
                 '
-                iPos = ((((x + 7) \ 8) * y * 1) + 4) \ 2 + 1
+                dcx = ((((x + 7) \ 8) * y * 1) + 4) \ 2 + 1
             End If
-            ReDim D(iPos)
+            ReDim D(dcx)
             '
             '   データファイルを開き、全体を配列へ格納
             '
@@ -285,7 +285,7 @@ Public Class N88_char
     '
     Private Sub btnImageDraw_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImageDraw.Click
         Dim bb() As Byte
-        Dim i, ipos, di, ri, bi, x, y, lx, cx, iii, ix, dcx As Integer
+        Dim i, ipos, bi, ri, gi, x, y, lx, ly, byteNo, ix, dcx As Integer
         Dim colB, colR, colG As Integer
         Dim kkk As String = ""
         '
@@ -294,19 +294,19 @@ Public Class N88_char
         ' Nothing is drawn until the list holds the width and height.
         If Cnt < 2 Then Exit Sub
         lx = D(0)
-        cx = D(1)
+        ly = D(1)
         If radColor.Checked Then
             '
             '   カラーモードの場合
             '   　画像データサイズの分だけを求める（x/8端数切り上げ*y*3、加算バイト + 2バイト単位変換）
             '
-            dcx = ((((lx + 7) \ 8) * cx * 3) + 4) \ 2 + 1
+            dcx = ((((lx + 7) \ 8) * ly * 3) + 4) \ 2 + 1
         Else
             '
             '   モノクロの場合
             '       画像の大きさの分だけを求める（x/8端数切り上げ*y、加算バイト + 2バイト単位変換）
             '
-            dcx = ((((lx + 7) \ 8) * cx * 1) + 4) \ 2 + 1
+            dcx = ((((lx + 7) \ 8) * ly * 1) + 4) \ 2 + 1
         End If
         '
         '   画像のサイズを調整
@@ -315,7 +315,7 @@ Public Class N88_char
             ' Each byte gives 8 pixels, so the width is rounded up to a multiple of 8. Example: a
             ' width of 10 gives 16.
             .Width = ((lx + 7) \ 8) * 8
-            .Height = cx
+            .Height = ly
             Gr.Dispose()
             Bm.Dispose()
             Bm = New Bitmap(.Width, .Height)
@@ -331,7 +331,7 @@ Public Class N88_char
         '
         '   配列へデータ取込（Byte単位へ分解）
         '
-        iii = 0
+        byteNo = 0
         For i = 0 To dcx
             ' The "0000" pad and the last four hex digits keep only the low 16 bits. Example: 5
             ' gives "0005", and -1, which ToString("X") writes as "FFFFFFFF", is cut to "FFFF".
@@ -341,10 +341,10 @@ Public Class N88_char
             Dim w2 As Byte = Convert.ToByte(kkk.Substring(2, 2), 16)
             ' The low byte is stored first, so each word is unpacked into bb low byte, then high
             ' byte.
-            bb(iii) = w2
-            iii += 1
-            bb(iii) = w1
-            iii += 1
+            bb(byteNo) = w2
+            byteNo += 1
+            bb(byteNo) = w1
+            byteNo += 1
         Next i
         '
         '   データを画像形式へ変換
@@ -352,7 +352,7 @@ Public Class N88_char
         lx = (lx + 7) \ 8
         ' Skip the four bytes of the width and height words.
         ipos = 4
-        For y = 0 To cx - 1
+        For y = 0 To ly - 1
             If radColor.Checked Then
                 '
                 '   カラーモードの場合
@@ -361,12 +361,12 @@ Public Class N88_char
                     ' Each colour row holds three planes of lx bytes in turn: blue, then red, then
                     ' green. Example with lx = 2: row 0 uses bytes 4-5 for blue, 6-7 for red and
                     ' 8-9 for green.
-                    di = ipos
+                    bi = ipos
                     ri = (ipos + lx)
-                    bi = (ipos + (lx * 2))
+                    gi = (ipos + (lx * 2))
                     For ix = 0 To 7
                         ' Bit 7 is the leftmost pixel of each byte.
-                        If (bb(di) And (2 ^ (7 - ix))) <> 0 Then
+                        If (bb(bi) And (2 ^ (7 - ix))) <> 0 Then
                             colB = 255
                         Else
                             colB = 0
@@ -376,7 +376,7 @@ Public Class N88_char
                         Else
                             colR = 0
                         End If
-                        If (bb(bi) And (2 ^ (7 - ix))) <> 0 Then
+                        If (bb(gi) And (2 ^ (7 - ix))) <> 0 Then
                             colG = 255
                         Else
                             colG = 0
@@ -387,9 +387,9 @@ Public Class N88_char
                     Next ix
                     ipos += 1
                 Next x
-                ' bi points at the last green byte of this row, so the next row starts right after
+                ' gi points at the last green byte of this row, so the next row starts right after
                 ' it.
-                ipos = bi + 1
+                ipos = gi + 1
             Else
                 '
                 '   モノクロモードの場合
