@@ -40,7 +40,7 @@ Public Class N88_char
     ' ＊データを入力する
     '
     Private Sub txtData_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtData.KeyPress
-        Dim kkk As Boolean
+        Dim passThrough As Boolean
         Dim dcx As Integer
         Dim lx As Integer
         Dim ly As Integer
@@ -49,9 +49,9 @@ Public Class N88_char
         '   入力されたデータが指定されていないモードでの文字の場合は破棄
         '       10進数の場合は数字と符号、16進数の場合は数字と英字を受け付ける
         '
-        kkk = (xk >= "0"c AndAlso xk <= "9"c OrElse xk = Chr(Keys.Back))
+        passThrough = (xk >= "0"c AndAlso xk <= "9"c OrElse xk = Chr(Keys.Back))
         ' Digits and Backspace pass through in both modes.
-        If (kkk) Then
+        If (passThrough) Then
             Exit Sub
         ElseIf xk = "-"c Then
             If radHexaDecimal.Checked Then e.Handled = True
@@ -132,7 +132,7 @@ Public Class N88_char
     ' ＊読込ボタンが押された場合
     '
     Private Sub btnLoad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLoad.Click
-        Dim kkk, wdir As String
+        Dim token, fileName As String
         Dim dcx, x, y As Integer
         '
         '   データファイルを開く
@@ -140,18 +140,18 @@ Public Class N88_char
         cdlFileOpen.DefaultExt = ".n88"
         cdlFileOpen.Filter = "N88画像データ(*.n88)|*.n88|総てのファイル(*.*)|*.*"
         If cdlFileOpen.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            kkk = ""
-            wdir = cdlFileOpen.FileName
+            token = ""
+            fileName = cdlFileOpen.FileName
             '
             '   ヘッダー情報から画素数を求める
             '
-            FileOpen(1, wdir, OpenMode.Input)
+            FileOpen(1, fileName, OpenMode.Input)
             ' The header is read in the chosen radix, as the values below are.
             Try
-                Input(1, kkk)
-                x = System.Convert.ToInt16(kkk, If(radDecimal.Checked, 10, 16))
-                Input(1, kkk)
-                y = System.Convert.ToInt16(kkk, If(radDecimal.Checked, 10, 16))
+                Input(1, token)
+                x = System.Convert.ToInt16(token, If(radDecimal.Checked, 10, 16))
+                Input(1, token)
+                y = System.Convert.ToInt16(token, If(radDecimal.Checked, 10, 16))
             Catch exp As Exception
                 MessageBox.Show(exp.Message)
                 Exit Sub
@@ -176,25 +176,25 @@ Public Class N88_char
             '   データファイルを開き、全体を配列へ格納
             '
             Cnt = 0
-            FileOpen(1, wdir, OpenMode.Input)
+            FileOpen(1, fileName, OpenMode.Input)
             ' Every value, the header included, goes into D in file order, so D(0) and D(1) again
             ' hold the width and height. The file carries no radix, so values are read using the
             ' current decimal or hex setting.
             Do While Not EOF(1)
                 Try
-                    Input(1, kkk)
+                    Input(1, token)
                     ' A base-16 ToInt16 takes up to four hex digits, so "FFFF" reads as -1.
                     ' Decimal input must lie between -32768 and 32767.
                     If radDecimal.Checked Then
                         '
                         '   １０進数表示の場合
                         '
-                        D(Cnt) = System.Convert.ToInt16(kkk)    '   10進数文字を10進数変数へ格納
+                        D(Cnt) = System.Convert.ToInt16(token)    '   10進数文字を10進数変数へ格納
                     Else
                         '
                         '   １６進数表示の場合
                         '
-                        D(Cnt) = System.Convert.ToInt16(kkk, 16)    '   １６進数文字を１６進数変数へ格納
+                        D(Cnt) = System.Convert.ToInt16(token, 16)    '   １６進数文字を１６進数変数へ格納
                     End If
                     Cnt += 1
                 Catch exp As Exception
@@ -255,7 +255,7 @@ Public Class N88_char
     '
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         Dim i As Integer
-        Dim wdir As String
+        Dim fileName As String
         '
         '   データが存在する場合のみ保存する
         '
@@ -266,8 +266,8 @@ Public Class N88_char
             cdlFileSave.DefaultExt = ".n88"
             cdlFileSave.Filter = "N88画像データ(*.n88)|*.n88|総てのファイル(*.*)|*.*"
             If cdlFileSave.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                wdir = cdlFileSave.FileName
-                FileOpen(1, wdir, OpenMode.Output)
+                fileName = cdlFileSave.FileName
+                FileOpen(1, fileName, OpenMode.Output)
                 '
                 '   データの同内容代入
                 '
@@ -287,7 +287,7 @@ Public Class N88_char
         Dim bb() As Byte
         Dim i, ipos, bi, ri, gi, x, y, lx, ly, byteNo, ix, dcx As Integer
         Dim colB, colR, colG As Integer
-        Dim kkk As String = ""
+        Dim hexText As String = ""
         '
         '   画像の大きさを求める
         '
@@ -335,10 +335,10 @@ Public Class N88_char
         For i = 0 To dcx
             ' The "0000" pad and the last four hex digits keep only the low 16 bits. Example: 5
             ' gives "0005", and -1, which ToString("X") writes as "FFFFFFFF", is cut to "FFFF".
-            kkk = "0000" + D(i).ToString("X")
-            kkk = kkk.Substring(kkk.Length - 4)
-            Dim w1 As Byte = Convert.ToByte(kkk.Substring(0, 2), 16)
-            Dim w2 As Byte = Convert.ToByte(kkk.Substring(2, 2), 16)
+            hexText = "0000" + D(i).ToString("X")
+            hexText = hexText.Substring(hexText.Length - 4)
+            Dim w1 As Byte = Convert.ToByte(hexText.Substring(0, 2), 16)
+            Dim w2 As Byte = Convert.ToByte(hexText.Substring(2, 2), 16)
             ' The low byte is stored first, so each word is unpacked into bb low byte, then high
             ' byte.
             bb(byteNo) = w2
@@ -413,32 +413,32 @@ Public Class N88_char
     ' ＊画像の保存
     '
     Private Sub btnImageSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImageSave.Click
-        Dim kkk As String
+        Dim fileName As String
         ' Sdir is set only after an image is saved, and it seeds both dialogs with that folder.
         If Sdir <> "" Then
             cdlFileOpen.InitialDirectory = Sdir
             cdlFileSave.InitialDirectory = Sdir
         End If
         If cdlFileOpen.FileName <> "" Then
-            kkk = cdlFileOpen.FileName
+            fileName = cdlFileOpen.FileName
             ' Strips the folder and extension so the last file's base name can be reused.
-            kkk = kkk.Substring(kkk.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1)
-            kkk = IO.Path.GetFileNameWithoutExtension(kkk)
+            fileName = fileName.Substring(fileName.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1)
+            fileName = IO.Path.GetFileNameWithoutExtension(fileName)
         Else
-            kkk = "NoTitle"
+            fileName = "NoTitle"
         End If
-        cdlFileOpen.FileName = kkk + ".n88"
-        cdlFileSave.FileName = kkk + ".png"
+        cdlFileOpen.FileName = fileName + ".n88"
+        cdlFileSave.FileName = fileName + ".png"
         cdlFileSave.DefaultExt = ".png"
         cdlFileSave.Filter = "N88画像データ(*.png)|*.png|総てのファイル(*.*)|*.*"
         If cdlFileSave.ShowDialog() = Windows.Forms.DialogResult.OK Then
             ' The saved PNG name becomes the base for the next suggested name.
             cdlFileOpen.FileName = cdlFileSave.FileName
-            kkk = cdlFileOpen.FileName
-            Sdir = kkk.Substring(0, kkk.LastIndexOf(IO.Path.DirectorySeparatorChar))
+            fileName = cdlFileOpen.FileName
+            Sdir = fileName.Substring(0, fileName.LastIndexOf(IO.Path.DirectorySeparatorChar))
             ' The file format comes from the image, not from the extension. GDI+ writes a bitmap
             ' made in memory as PNG.
-            picConv.Image.Save(kkk)
+            picConv.Image.Save(fileName)
             MsgBox("画像を保存しました", MsgBoxStyle.Information, "通知")
         End If
     End Sub
@@ -448,7 +448,7 @@ Public Class N88_char
     ' ＊データを入力する（外字用）
     '
     Private Sub txtDataKPLOAD_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtData01.KeyPress, txtData02.KeyPress, txtData03.KeyPress, txtData04.KeyPress, txtData05.KeyPress, txtData06.KeyPress, txtData07.KeyPress, txtData08.KeyPress, txtData09.KeyPress, txtData10.KeyPress, txtData11.KeyPress, txtData12.KeyPress, txtData13.KeyPress, txtData14.KeyPress, txtData15.KeyPress, txtData16.KeyPress
-        Dim kkk As Boolean
+        Dim passThrough As Boolean
         Dim num As Integer
         Dim wct As System.Windows.Forms.TextBox
         Dim wcx As String
@@ -457,8 +457,8 @@ Public Class N88_char
         '   入力されたデータが指定されていないモードでの文字の場合は破棄
         '       10進数の場合は数字と符号、16進数の場合は数字と英字を受け付ける
         '
-        kkk = (xk >= "0"c AndAlso xk <= "9"c OrElse xk = Chr(Keys.Back))
-        If (kkk) Then
+        passThrough = (xk >= "0"c AndAlso xk <= "9"c OrElse xk = Chr(Keys.Back))
+        If (passThrough) Then
             Exit Sub
         ElseIf xk = "-"c Then
             If radHexaDecimal.Checked Then e.Handled = True
@@ -492,7 +492,7 @@ Public Class N88_char
     '
     Private Sub btnPatternDataLoad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPatternDataLoad.Click
         Dim wLoad() As Integer
-        Dim msh, kkk As String
+        Dim boxName, token As String
         Dim fNum, wCnt As Integer
         '
         '   データファイルを開く
@@ -503,23 +503,22 @@ Public Class N88_char
             ' 18 slots hold either a file of 16 pattern rows or 18 values whose first two are
             ' dropped.
             ReDim wLoad(17)
-            kkk = ""
-            msh = cdlFileOpen.FileName
+            token = ""
             wCnt = 0
-            FileOpen(1, msh, OpenMode.Input)
+            FileOpen(1, cdlFileOpen.FileName, OpenMode.Input)
             Do While Not EOF(1)
                 Try
-                    Input(1, kkk)
+                    Input(1, token)
                     If radDecimal.Checked Then
                         '
                         '   １０進数表示の場合
                         '
-                        wLoad(wCnt) = System.Convert.ToInt16(kkk)    '   10進数文字を10進数変数へ格納
+                        wLoad(wCnt) = System.Convert.ToInt16(token)    '   10進数文字を10進数変数へ格納
                     Else
                         '
                         '   １６進数表示の場合
                         '
-                        wLoad(wCnt) = System.Convert.ToInt16(kkk, 16)    '   １６進数文字を１６進数変数へ格納
+                        wLoad(wCnt) = System.Convert.ToInt16(token, 16)    '   １６進数文字を１６進数変数へ格納
                     End If
                     wCnt += 1
                 Catch exp As Exception
@@ -552,11 +551,11 @@ Public Class N88_char
             ' As after the clear button, the next two entries are the width and height again.
             Cnt = 0
             For fNum = 1 To 16
-                msh = "txtData" + fNum.ToString("00")
+                boxName = "txtData" + fNum.ToString("00")
                 If radDecimal.Checked Then
-                    grpKPLOAD.Controls(msh).Text = wLoad(fNum - 1).ToString
+                    grpKPLOAD.Controls(boxName).Text = wLoad(fNum - 1).ToString
                 Else
-                    grpKPLOAD.Controls(msh).Text = (wLoad(fNum - 1) And &HFFFF).ToString("X")
+                    grpKPLOAD.Controls(boxName).Text = (wLoad(fNum - 1) And &HFFFF).ToString("X")
                 End If
             Next fNum
         End If
@@ -566,21 +565,20 @@ Public Class N88_char
     '
     Private Sub btnPatternDataSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPatternDataSave.Click
         Dim fNum As Integer
-        Dim wSave As String
-        Dim msh As String
+        Dim fileName As String
+        Dim boxName As String
         '
         '   データファイルを開く
         '
         cdlFileSave.DefaultExt = ".kpl"
         cdlFileSave.Filter = "N88画像データ(*.kpl)|*.kpl|総てのファイル(*.*)|*.*"
         If cdlFileSave.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            wSave = cdlFileSave.FileName
-            msh = ""
-            FileOpen(1, wSave, OpenMode.Output)
+            fileName = cdlFileSave.FileName
+            FileOpen(1, fileName, OpenMode.Output)
             ' Boxes are written as typed, one per line, with empty boxes written as empty lines.
             For fNum = 1 To 16
-                msh = "txtData" + fNum.ToString("00")
-                PrintLine(1, grpKPLOAD.Controls(msh).Text)
+                boxName = "txtData" + fNum.ToString("00")
+                PrintLine(1, grpKPLOAD.Controls(boxName).Text)
             Next fNum
             FileClose(1)
         End If
@@ -604,20 +602,20 @@ Public Class N88_char
     Private Sub btnPatternDraw_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPatternDraw.Click
         Dim wNum(15) As Integer
         Dim bbb(31) As Byte
-        Dim fNum, iii, jjj, bitNo As Integer
-        Dim msh, kkk As String
+        Dim fNum, rowNo, byteNo, bitNo As Integer
+        Dim boxText, hexText As String
         Dim b1, b2 As Byte
 
         '
         '   入力欄からデータを取得する
         '
         For fNum = 0 To 15
-            msh = grpKPLOAD.Controls("txtData" + (fNum + 1).ToString("00")).Text
+            boxText = grpKPLOAD.Controls("txtData" + (fNum + 1).ToString("00")).Text
             Try
                 If radDecimal.Checked Then
-                    wNum(fNum) = Integer.Parse(msh)
+                    wNum(fNum) = Integer.Parse(boxText)
                 Else
-                    wNum(fNum) = System.Convert.ToInt32(msh, 16)
+                    wNum(fNum) = System.Convert.ToInt32(boxText, 16)
                 End If
             Catch exp As Exception
                 ' An empty box or one that is not a number leaves the pattern as it was.
@@ -626,10 +624,10 @@ Public Class N88_char
             End Try
         Next fNum
         For fNum = 0 To 15
-            kkk = "0000" + wNum(fNum).ToString("X")
-            kkk = kkk.Substring(kkk.Length - 4)
-            b1 = Convert.ToByte(kkk.Substring(0, 2), 16)
-            b2 = Convert.ToByte(kkk.Substring(2, 2), 16)
+            hexText = "0000" + wNum(fNum).ToString("X")
+            hexText = hexText.Substring(hexText.Length - 4)
+            b1 = Convert.ToByte(hexText.Substring(0, 2), 16)
+            b2 = Convert.ToByte(hexText.Substring(2, 2), 16)
             ' The low byte goes first and becomes the left 8 pixels. Example: &H00FF lights pixels
             ' 0-7 and leaves 8-15 unlit.
             bbb(fNum * 2) = b2
@@ -639,42 +637,42 @@ Public Class N88_char
         ' 画像形式へ変換
         '
         Gp.Clear(picBackColor.BackColor)
-        For iii = 0 To 15
-            For jjj = 0 To 1
+        For rowNo = 0 To 15
+            For byteNo = 0 To 1
                 For bitNo = 0 To 7
-                    If (bbb(iii * 2 + jjj) And (2 ^ (7 - bitNo))) <> 0 Then
-                        Bp.SetPixel(jjj * 8 + bitNo, iii, picForeColor.BackColor)
+                    If (bbb(rowNo * 2 + byteNo) And (2 ^ (7 - bitNo))) <> 0 Then
+                        Bp.SetPixel(byteNo * 8 + bitNo, rowNo, picForeColor.BackColor)
                     End If
                 Next bitNo
-            Next jjj
-        Next iii
+            Next byteNo
+        Next rowNo
         picPattern.Refresh()
     End Sub
     '
     ' ＊外字の保存
     '
     Private Sub btnPatternSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPatternSave.Click
-        Dim kkk As String
+        Dim fileName As String
         If Sdir <> "" Then
             cdlFileOpen.InitialDirectory = Sdir
             cdlFileSave.InitialDirectory = Sdir
         End If
         If cdlFileOpen.FileName <> "" Then
-            kkk = cdlFileOpen.FileName
-            kkk = kkk.Substring(kkk.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1)
-            kkk = IO.Path.GetFileNameWithoutExtension(kkk)
+            fileName = cdlFileOpen.FileName
+            fileName = fileName.Substring(fileName.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1)
+            fileName = IO.Path.GetFileNameWithoutExtension(fileName)
         Else
-            kkk = "NoTitle"
+            fileName = "NoTitle"
         End If
-        cdlFileOpen.FileName = kkk + ".n88"
-        cdlFileSave.FileName = kkk + ".png"
+        cdlFileOpen.FileName = fileName + ".n88"
+        cdlFileSave.FileName = fileName + ".png"
         cdlFileSave.DefaultExt = ".png"
         cdlFileSave.Filter = "N88画像データ(*.png)|*.png|総てのファイル(*.*)|*.*"
         If cdlFileSave.ShowDialog() = Windows.Forms.DialogResult.OK Then
             cdlFileOpen.FileName = cdlFileSave.FileName
-            kkk = cdlFileOpen.FileName
-            Sdir = kkk.Substring(0, kkk.LastIndexOf(IO.Path.DirectorySeparatorChar))
-            picPattern.Image.Save(kkk)
+            fileName = cdlFileOpen.FileName
+            Sdir = fileName.Substring(0, fileName.LastIndexOf(IO.Path.DirectorySeparatorChar))
+            picPattern.Image.Save(fileName)
             MsgBox("外字を保存しました", MsgBoxStyle.Information, "通知")
         End If
     End Sub
